@@ -1,0 +1,4 @@
+Partial Class XtraPrint4TelvaLio
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
