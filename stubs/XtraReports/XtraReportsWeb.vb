@@ -42,6 +42,7 @@ Namespace DevExpress.XtraReports.Web
     Private Sub WriteBand(ByVal writer As HtmlTextWriter, ByVal band As Band, ByVal row As DataRow)
       writer.AddStyleAttribute("position", "relative")
       writer.AddStyleAttribute("height", band.Height & "px")
+      If Report.Font IsNot Nothing Then writer.AddStyleAttribute("font", Report.Font.SizeInPoints & "pt " & Report.Font.Name)
       writer.RenderBeginTag(HtmlTextWriterTag.Div)
       For Each Control In band.Controls
         WriteControl(writer, Control, row)
@@ -59,6 +60,7 @@ Namespace DevExpress.XtraReports.Web
       writer.AddStyleAttribute("top", control.Location.Y & "px")
       writer.AddStyleAttribute("width", control.Size.Width & "px")
       writer.AddStyleAttribute("height", control.Size.Height & "px")
+      writer.AddStyleAttribute("overflow", "hidden")
       If control.Font IsNot Nothing AndAlso control.Font.Bold Then writer.AddStyleAttribute("font-weight", "bold")
       If control.TextAlignment = TextAlignment.TopRight Then writer.AddStyleAttribute("text-align", "right")
       For Each Side In {BorderSide.Left, BorderSide.Top, BorderSide.Right, BorderSide.Bottom}
