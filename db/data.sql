@@ -1,8 +1,8 @@
 -- Sample data: the bill SP 11 of 2017-04-04 of store 1 that ShowJalneLor.aspx shows.
 
-INSERT INTO Setup (ClientName) VALUES ('Sample Traders');
+INSERT INTO Setup (ClientName) VALUES ('Telva Lio');
 
-INSERT INTO Store VALUES (1, 'Sample Traders Co', '12 Bazaar Street', 'Gandhipuram', NULL, 'Coimbatore',
+INSERT INTO Store VALUES (1, 'Telva Lio Stores', '12 Bazaar Street', 'Gandhipuram', NULL, 'Coimbatore',
   '641012', '0422-2345678', '9876543210', '0422-2345679', '33123456789', 'CST-4567');
 
 INSERT INTO WebSettings VALUES (1, 'Precision4Quantity', '3');
