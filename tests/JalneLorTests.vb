@@ -73,11 +73,11 @@ Public Class JalneLorTests
   End Sub
 
   <Theory>
-  <InlineData("T", 1, "2.00")>
-  <InlineData("SP", 11, "5.00")>
-  <InlineData("T", 2, "0")>
-  Public Sub CentralSalesTaxAboveZeroReplacesTheTaxRate(ByVal Series As String, ByVal Number As Integer, ByVal TaxRate As String)
-    Dim Report = Print(1, If(Series = "SP", "2017-04-04", "2017-04-05"), Series, Number)
+  <InlineData("2017-04-05", "T", 1, "2.00")>
+  <InlineData("2017-04-04", "SP", 11, "5.00")>
+  <InlineData("2017-04-05", "T", 2, "0")>
+  Public Sub CentralSalesTaxAboveZeroReplacesTheTaxRate(ByVal BillDate As String, ByVal Series As String, ByVal Number As Integer, ByVal TaxRate As String)
+    Dim Report = Print(1, BillDate, Series, Number)
 
     Assert.Equal(TaxRate, Products(Report).Rows(0)("TaxRate"))
   End Sub
