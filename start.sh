@@ -22,6 +22,7 @@ dotnet build -nologo -v q src/FennorenBillTransaction.vbproj
 
 mkdir -p run
 [ -f run/nginx.pid ] && nginx -c "$ROOT/run/nginx.conf" -s stop 2>/dev/null || true
+for i in $(seq 50); do [ -f run/nginx.pid ] || break; sleep 0.1; done
 pkill -f "fastcgi-mono-server4.*$ROOT" || true
 rm -f run/fastcgi.sock
 sed "s|@PORT@|$PORT|g; s|@ROOT@|$ROOT|g" host/nginx.conf > run/nginx.conf
