@@ -412,7 +412,7 @@ Public Class JalneLor
       Precision4Reports = Helper.GetPrecision4Reports
 
       ' From here PrecnQty holds the report quantity precision, not the store setting read
-      ' earlier; both quantity totals below use it.
+      ' earlier; both quantity totals below use its format, strFormatQty.
       PrecnQty = Helper.GetPrecision4XtraReportQty(Con, False, Nothing, False, Nothing, False, Nothing)
 
 
@@ -445,9 +445,9 @@ Public Class JalneLor
           End If
         Next
       End If
-      ' The summed quantity is passed through the PrecnQty format first, so both quantity labels
+      ' The summed quantity is passed through the strFormatQty format first, so both quantity labels
       ' show the same rounded total.
-      QuantityXtra = CDbl(Format(Val(Quantity), PrecnQty))
+      QuantityXtra = CDbl(Format(Val(Quantity), strFormatQty))
 
       If TaxCode <> "" Then
         TaxObj = New Tax("TaxCode='" & TaxCode & "'", Con)
@@ -495,8 +495,8 @@ Public Class JalneLor
       ''Text Boxes to display the Total Calculated Values With Format 
       rptMasterBilling.lblT1UnitAmt.Text = String.Format("{0:F2}", GrossAmount)
       rptMasterBilling.lblTUnitAmt.Text = String.Format("{0:F2}", GrossAmount)
-      rptMasterBilling.lblT1Qty.Text = QuantityXtra.ToString(PrecnQty)
-      rptMasterBilling.lblTQty.Text = QuantityXtra.ToString(PrecnQty)
+      rptMasterBilling.lblT1Qty.Text = QuantityXtra.ToString(strFormatQty)
+      rptMasterBilling.lblTQty.Text = QuantityXtra.ToString(strFormatQty)
       rptMasterBilling.lblTTaxAmt.Text = String.Format("{0:F2}", TaxAmount)
       rptMasterBilling.lblT1TaxAmt.Text = String.Format("{0:F2}", TaxAmount)
 

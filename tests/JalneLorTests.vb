@@ -46,6 +46,7 @@ Public Class JalneLorTests
     Assert.Equal("/shopaid/logo/TelvaLio/BillLogo.jpg", Report.Pboxlogo.ImageUrl)
 
     Assert.Equal("3.000", Report.lblTQty.Text)
+    Assert.Equal("3.000", Report.lblT1Qty.Text)
     Assert.Equal("1176.00", Report.lblT1UnitAmt.Text)
     Assert.Equal("58.80", Report.lblTTaxAmt.Text)
     Assert.Equal("1234.80", Report.lblTAmount.Text)

@@ -78,7 +78,7 @@ Namespace Global.Fennoren.Web.Help
     End Function
 
     ''' <summary>
-    ''' The quantity format of the reports, such as "0.000", from the first Precision4Quantity
+    ''' The quantity precision of the reports, such as "3", from the first Precision4Quantity
     ''' setting by store code. The three flag/value pairs are not read: every caller leaves them
     ''' unset.
     ''' </summary>
@@ -86,7 +86,7 @@ Namespace Global.Fennoren.Web.Help
       Using Cmd As DbCommand = Con.CreateCommand
         Cmd.CommandText = "SELECT OptionValue FROM WebSettings WHERE OptionName = @OptionName ORDER BY StoreCode LIMIT 1"
         AddParameter(Cmd, "OptionName", "Precision4Quantity")
-        Return GetPrecision4FormatFnc(CInt(Cmd.ExecuteScalar))
+        Return Convert.ToString(Cmd.ExecuteScalar)
       End Using
     End Function
 
