@@ -103,7 +103,7 @@ CREATE FUNCTION ssp_GetCustomerDetails4PrintOut(Code text) RETURNS text AS $$
   SELECT xmlelement(name "CustomerDetails", xmlagg(xmlelement(name "Customer", xmlattributes(
     CustomerCode AS "CustomerCode", CustomerName AS "CustomerName", CAAddress1 AS "CAAddress1",
     CAAddress2 AS "CAAddress2", CAAddress3 AS "CAAddress3", CACityName AS "CACityName",
-    CAStateName AS "CAStateName", CountryName AS "CountryName", CAPincode AS "CAPincode",
+    CAStateName AS "CAStateName", CountryName AS "CountryName", CAPincode AS "CAPinCode",
     CALandLine AS "CALandLine", CAMobile AS "CAMobile", CAEmail AS "CAEmail"))))::text
   FROM Customer
   WHERE CustomerCode = Code

@@ -372,8 +372,8 @@ Public Class JalneLor
       If (CustomerNode.Attributes("CountryName") IsNot Nothing) AndAlso Trim(CustomerNode.Attributes("CountryName").Value) <> "" Then
         SCustomer.Append(CustomerNode.Attributes("CountryName").Value & vbNewLine)
       End If
-      If (CustomerNode.Attributes("CAPincode") IsNot Nothing) AndAlso Trim(CustomerNode.Attributes("CAPincode").Value) <> "" Then
-        SCustomer.Append("Pincode  : " & CustomerNode.Attributes("CAPincode").Value & vbNewLine)
+      If (CustomerNode.Attributes("CAPinCode") IsNot Nothing) AndAlso Trim(CustomerNode.Attributes("CAPinCode").Value) <> "" Then
+        SCustomer.Append("Pincode  : " & CustomerNode.Attributes("CAPinCode").Value & vbNewLine)
       End If
       If (CustomerNode.Attributes("CALandLine") IsNot Nothing) AndAlso Trim(CustomerNode.Attributes("CALandLine").Value) <> "" Then
         SCustomer.Append("LandLine : " & CustomerNode.Attributes("CALandLine").Value & vbNewLine)
