@@ -1,4 +1,0 @@
-Partial Class XtraPrint4TelvaLio
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
