@@ -181,7 +181,7 @@ Public Class JalneLor
     Dim InvDetailsXML As System.Xml.XmlDocument
     Dim InvDetailsDS As DataSet
     Dim InvMasterDS As DataSet
-    Dim PrnStr1 As UShort
+    Dim PrintStep As UShort
     Dim BillInfoXML As New System.Xml.XmlDocument
     Dim PrecnQty As String
     Dim Precision4Trans As String
@@ -205,9 +205,9 @@ Public Class JalneLor
 
     Try
       ParamTable = New Hashtable
-      ' PrnStr1 marks the last step reached and the catch below puts it in the error text, so keep
+      ' PrintStep marks the last step reached and the catch below puts it in the error text, so keep
       ' the markers in step order when moving code.
-      PrnStr1 = "1"
+      PrintStep = 1
 
       Con = Helper.GetConnection
       If Con.State <> ConnectionState.Open Then
@@ -233,7 +233,7 @@ Public Class JalneLor
 
       ' Each helper returns either XML or an error text; a result without <BillInfo> is taken as
       ' that error and thrown with the procedure name.
-      PrnStr1 = "2"
+      PrintStep = 2
 
       '**********  GETTING BILL HEADER NODE ******************
       If InvHeader.Contains("<BillInfo>") Then
@@ -242,12 +242,12 @@ Public Class JalneLor
       Else
         Throw New ApplicationException(InvHeader & " - ssp_BillCopyHeader4Print")
       End If
-      PrnStr1 = "3"
+      PrintStep = 3
 
       ' The BillHeader element must carry CustomerCode, ROD, TINNumber, CSTNumber and BillAmount,
       ' since they are read below without a null check.
       node = BillInfoXML.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
-      PrnStr1 = "4"
+      PrintStep = 4
 
       If InvDetails.Contains("<BillInfo>") Then
         InvDetailsXML = New System.Xml.XmlDocument
@@ -255,7 +255,7 @@ Public Class JalneLor
       Else
         Throw New ApplicationException(InvDetails & " - ssp_BillCopyDetail4Print")
       End If
-      PrnStr1 = "5"
+      PrintStep = 5
 
       '**********  GETTING CUSTOMER NODE ******************
 
@@ -342,7 +342,7 @@ Public Class JalneLor
         End If
       End If
 
-      PrnStr1 = "6"
+      PrintStep = 6
 
       '****** Customer Details
       CustomerNode = CustomerXMLDoc.DocumentElement.SelectSingleNode("//CustomerDetails/Customer")
@@ -352,7 +352,7 @@ Public Class JalneLor
       End If
 
 
-      PrnStr1 = "7"
+      PrintStep = 7
 
       If (CustomerNode.Attributes("CAAddress1") IsNot Nothing) AndAlso Trim(CustomerNode.Attributes("CAAddress1").Value) <> "" Then
         SCustomer.Append(CustomerNode.Attributes("CAAddress1").Value & "," & vbNewLine)
@@ -384,14 +384,14 @@ Public Class JalneLor
 
       ' The customer's address block goes into lblSupplierDetails.
       rptMasterBilling.lblSupplierDetails.Text = SCustomer.ToString
-      PrnStr1 = "8"
+      PrintStep = 8
 
       If (CustomerNode.Attributes("CAMobile") IsNot Nothing) AndAlso Trim(CustomerNode.Attributes("CAMobile").Value) <> "" Then
         ' Val keeps only the leading number, so "98765-43210" prints as 98765.
         rptMasterBilling.lblConatctNo.Text = Val(CustomerNode.Attributes("CAMobile").Value)
       End If
 
-      PrnStr1 = "9"
+      PrintStep = 9
 
       '****** Invoice Details
 
@@ -405,7 +405,7 @@ Public Class JalneLor
       InvDetailsDS = New DataSet("Product")
       InvDetailsDS.ReadXml(sReader)
 
-      PrnStr1 = "10"
+      PrintStep = 10
 
       TaxCode = ""
       Precision4Trans = Helper.GetPrecision4Trans
@@ -464,7 +464,7 @@ Public Class JalneLor
         End If
       End If
 
-      PrnStr1 = "11"
+      PrintStep = 11
 
       rptMasterBilling.DataSource = InvDetailsDS
       rptMasterBilling.DataMember = "Product"
@@ -506,7 +506,7 @@ Public Class JalneLor
       rptMasterBilling.lblSPTinNo.Text = node.Attributes("TINNumber").Value
       rptMasterBilling.lblSPCstNo.Text = node.Attributes("CSTNumber").Value
 
-      PrnStr1 = "12"
+      PrintStep = 12
       If Not IsDBNull(TransAmount) Then
         rptMasterBilling.lblAmount.Text = Format(TransAmount, Precision4Reports)
         ' The words come from the header's BillAmount, the same field bound to lblT1Amount, not
@@ -522,7 +522,7 @@ Public Class JalneLor
     Catch ex As Exception
       ' Only the last step number and the message reach the caller; the original exception is not
       ' attached as the inner exception.
-      Throw New ApplicationException("Error At : " & PrnStr1 & "     Error : " & ex.Message)
+      Throw New ApplicationException("Error At : " & PrintStep & "     Error : " & ex.Message)
     Finally
       ' The connection is closed on success as well as failure; the returned report is bound to
       ' the in-memory datasets filled above.
