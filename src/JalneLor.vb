@@ -447,7 +447,7 @@ Public Class JalneLor
       End If
       ' The summed quantity is passed through the strFormatQty format first, so both quantity labels
       ' show the same rounded total.
-      QuantityXtra = CDbl(Format(Val(Quantity), strFormatQty))
+      QuantityXtra = CDbl(Format(Quantity, strFormatQty))
 
       If TaxCode <> "" Then
         TaxObj = New Tax("TaxCode='" & TaxCode & "'", Con)
