@@ -23,8 +23,6 @@ Partial Public Class ShowJalneLor
         ' CType throws InvalidCastException unless the "JalneLor" format's CreatePrint returns an
         ' XtraReport.
         Me.rptViewer.Report = CType(result, DevExpress.XtraReports.UI.XtraReport)
-
-        Return
     End Sub
 
 End Class
